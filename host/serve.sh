@@ -22,7 +22,7 @@ web=$!
 trap 'kill $fastcgi $web 2>/dev/null; wait' EXIT
 trap 'exit 130' INT TERM
 for _ in $(seq 50); do
-	(exec 3<>/dev/tcp/127.0.0.1/80) 2>/dev/null && break
+	(exec 3<>/dev/tcp/127.0.0.1/80 4<>/dev/tcp/127.0.0.1/9000) 2>/dev/null && break
 	sleep 0.2
 done
 echo "serve.sh: http://localhost/CustomReporting.aspx is served."
