@@ -6,7 +6,11 @@
 set -u
 cd "$(dirname "$0")/.." || exit 1
 root=$PWD
-if (exec 3<>/dev/tcp/127.0.0.1/80) 2>/dev/null; then
+# Whether something accepts connections on 127.0.0.1 at port $1.
+listening() {
+	(exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null
+}
+if listening 80; then
 	echo "serve.sh: something already holds port 80 on 127.0.0.1; stop it first." >&2
 	exit 1
 fi
@@ -22,7 +26,7 @@ web=$!
 trap 'kill $fastcgi $web 2>/dev/null; wait' EXIT
 trap 'exit 130' INT TERM
 for _ in $(seq 50); do
-	(exec 3<>/dev/tcp/127.0.0.1/80 4<>/dev/tcp/127.0.0.1/9000) 2>/dev/null && break
+	listening 80 && listening 9000 && break
 	sleep 0.2
 done
 echo "serve.sh: http://localhost/CustomReporting.aspx is served."
