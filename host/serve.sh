@@ -29,6 +29,10 @@ for _ in $(seq 50); do
 	listening 80 && listening 9000 && break
 	sleep 0.2
 done
+if ! listening 80 || ! listening 9000; then
+	echo "serve.sh: nginx or fastcgi-mono-server4 did not start." >&2
+	exit 1
+fi
 echo "serve.sh: http://localhost/CustomReporting.aspx is served."
 if (($#)); then
 	"$@"
