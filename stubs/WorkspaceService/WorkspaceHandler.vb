@@ -19,6 +19,12 @@ Public Class WorkspaceHandler
     ''' </summary>
     Private Shared ReadOnly StringOperations() As String = {"CreateSession", "GetUserServers", "Report"}
 
+    ''' <summary>
+    ''' One serializer a result element, made on its first use: each serializer made with its own
+    ''' root builds an assembly that stays loaded as long as the process runs.
+    ''' </summary>
+    Private Shared ReadOnly Serializers As New System.Collections.Concurrent.ConcurrentDictionary(Of String, System.Xml.Serialization.XmlSerializer)
+
     Public ReadOnly Property IsReusable() As Boolean Implements System.Web.IHttpHandler.IsReusable
         Get
             Return True
@@ -56,7 +62,7 @@ Public Class WorkspaceHandler
             writer.WriteStartElement(operation.LocalName & "Response", ServiceNamespace)
             Dim root As New System.Xml.Serialization.XmlRootAttribute(operation.LocalName & "Result")
             root.Namespace = ServiceNamespace
-            Dim serializer As New System.Xml.Serialization.XmlSerializer(result.GetType(), root)
+            Dim serializer As System.Xml.Serialization.XmlSerializer = Serializers.GetOrAdd(root.ElementName, Function(name As String) New System.Xml.Serialization.XmlSerializer(result.GetType(), root))
             serializer.Serialize(writer, result)
             writer.WriteEndElement()
             writer.WriteEndElement()
