@@ -25,14 +25,14 @@ nginx -p "$root/" -c host/nginx.conf &
 web=$!
 trap 'kill $fastcgi $web 2>/dev/null; wait' EXIT
 trap 'exit 130' INT TERM
-for _ in $(seq 50); do
-	listening 80 && listening 9000 && break
+tries=0
+until listening 80 && listening 9000; do
+	if ((++tries == 50)); then
+		echo "serve.sh: nginx or fastcgi-mono-server4 did not start." >&2
+		exit 1
+	fi
 	sleep 0.2
 done
-if ! listening 80 || ! listening 9000; then
-	echo "serve.sh: nginx or fastcgi-mono-server4 did not start." >&2
-	exit 1
-fi
 echo "serve.sh: http://localhost/CustomReporting.aspx is served."
 if (($#)); then
 	"$@"
