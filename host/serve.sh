@@ -1,8 +1,8 @@
 #!/bin/bash
 # Builds every project, then serves the report page at / and the stand-in of the workspace SOAP
-# services at the folder of 004's default Url, through nginx on 127.0.0.1:80 and one
-# fastcgi-mono-server4. With a command, runs it while the host is up, then stops the host and
-# exits with the command's status; without one, serves until Ctrl-C or a kill stops both.
+# services at the folder of the ReportService proxy's default Url, through nginx on 127.0.0.1:80
+# and one fastcgi-mono-server4. With a command, runs it while the host is up, then stops the host
+# and exits with the command's status; without one, serves until Ctrl-C or a kill stops both.
 set -u
 cd "$(dirname "$0")/.." || exit 1
 root=$PWD
@@ -15,11 +15,11 @@ if listening 80; then
 	exit 1
 fi
 dotnet build || exit 1
-url=$(grep -o 'http://localhost/[^"]*/FilterService.asmx' 004_WindowsApplication1ReportService/src/FilterService.vb)
+url=$(grep -o 'http://localhost/[^"]*/FilterService.asmx' WindowsApplication1/ReportService/FilterService.vb)
 vpath=${url#http://localhost}
 vpath=${vpath%/FilterService.asmx}
 mkdir -p host/run
-fastcgi-mono-server4 --applications="/:$root/001_MyCustomReporting/src,$vpath:$root/stubs/WorkspaceService" --socket=tcp:127.0.0.1:9000 &
+fastcgi-mono-server4 --applications="/:$root/MyCustomReporting,$vpath:$root/stubs/WorkspaceService" --socket=tcp:127.0.0.1:9000 &
 fastcgi=$!
 nginx -p "$root/" -c host/nginx.conf &
 web=$!

@@ -5,7 +5,7 @@ namespace MyCustomReporting.Tests
 {
 	/// <summary>
 	/// Fetches the report page from the host that host/serve.sh starts, where the page reaches the
-	/// stand-in of the workspace services through 004's default Url.
+	/// stand-in of the workspace services through the ReportService proxy's default Url.
 	/// </summary>
 	public class CustomReportTests
 	{
